@@ -59,6 +59,67 @@ Public Module H2181NZ_Main
             .txt部門From.Text = strArgs(3)
             .txt部門To.Text = strArgs(4)
         End With
+        Call sub売上集計(frmCalendar, File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "売上.csv")))
         Return frmCalendar
+    End Function
+
+    ''' <summary>
+    ''' Fills the calendar's figures from the sales rows (a header line, then
+    ''' 日付,店舗,部門,客数,数量,売上金額,粗利額) whose shop and department lie in its ranges:
+    ''' udtDay_Data(k) the k-th day of the 月度, (32) the 月度, (33) the same 月度 a year before, and
+    ''' udtMonth_Data(j) the 月度 j months before.
+    ''' </summary>
+    Public Sub sub売上集計(ByVal frm As FrmH2181NZ_カレンダー, ByVal strLines() As String)
+        Dim strRows As New List(Of String())
+        For Each strLine As String In strLines.Skip(1)
+            Dim strItem() As String = strLine.Split(","c)
+            If CInt(strItem(1)) >= CInt(frm.txt店舗From.Text) AndAlso CInt(strItem(1)) <= CInt(frm.txt店舗To.Text) AndAlso
+               CInt(strItem(2)) >= CInt(frm.txt部門From.Text) AndAlso CInt(strItem(2)) <= CInt(frm.txt部門To.Text) Then
+                strRows.Add(strItem)
+            End If
+        Next
+
+        Dim int年月度 As Integer = CInt(Replace(frm.txt年月From.Text, "/", ""))
+        Dim dtmS As Date
+        Dim dtmE As Date
+        Call sub月度期間(frm, int年月度, dtmS, dtmE)
+        For intK As Integer = 1 To dtmE.Subtract(dtmS).Days + 1
+            frm.udtDay_Data(intK) = Fnc売上合計(strRows, dtmS.AddDays(intK - 1), dtmS.AddDays(intK - 1))
+        Next
+        frm.udtDay_Data(32) = Fnc売上合計(strRows, dtmS, dtmE)
+        Call sub月度期間(frm, int年月度 - 100, dtmS, dtmE)
+        frm.udtDay_Data(33) = Fnc売上合計(strRows, dtmS, dtmE)
+
+        For intJ As Integer = 1 To 12
+            Dim intYyyymm As Integer = CInt(Format(DateSerial(int年月度 \ 100, int年月度 Mod 100 - intJ, 1), "yyyyMM"))
+            Call sub月度期間(frm, intYyyymm, dtmS, dtmE)
+            Dim udtSum As FrmH2181NZ_カレンダー.Ddata = Fnc売上合計(strRows, dtmS, dtmE)
+            frm.udtMonth_Data(intJ).intYyyymm = intYyyymm
+            frm.udtMonth_Data(intJ).intKyaku = udtSum.intKyaku
+            frm.udtMonth_Data(intJ).intKosu = udtSum.intKosu
+            frm.udtMonth_Data(intJ).lngUrkei = udtSum.lngUrkei
+        Next
+    End Sub
+
+    ' The first and last day of the 月度 for the calendar's 期首 and 締日.
+    Private Sub sub月度期間(ByVal frm As FrmH2181NZ_カレンダー, ByVal int年月度 As Integer, ByRef dtmS As Date, ByRef dtmE As Date)
+        Dim obj日付 As New cls共通.mCls日付管理 With {.mint期首 = frm.mint期首, .mint締日 = frm.mint締日, .mintStart年月度 = int年月度, .mintEnd年月度 = int年月度}
+        obj日付.Fnc年月範囲取得()
+        dtmS = CDate(Format(obj日付.mintStart月日付, "0000/00/00"))
+        dtmE = CDate(Format(obj日付.mintEnd月日付, "0000/00/00"))
+    End Sub
+
+    Private Function Fnc売上合計(ByVal strRows As List(Of String()), ByVal dtmFrom As Date, ByVal dtmTo As Date) As FrmH2181NZ_カレンダー.Ddata
+        Dim udtSum As New FrmH2181NZ_カレンダー.Ddata
+        For Each strItem As String() In strRows
+            Dim dtm日付 As Date = CDate(strItem(0))
+            If dtm日付 >= dtmFrom AndAlso dtm日付 <= dtmTo Then
+                udtSum.intKyaku += CInt(strItem(3))
+                udtSum.intKosu += CInt(strItem(4))
+                udtSum.lngUrkei += CLng(strItem(5))
+                udtSum.lngSori += CLng(strItem(6))
+            End If
+        Next
+        Return udtSum
     End Function
 End Module
