@@ -1,3 +1,7 @@
+Imports System.Drawing.Printing
+Imports PdfSharp.Drawing
+Imports PdfSharp.Pdf
+
 ''' <summary>
 ''' The program's start: reads H2181NZ.ini beside the exe and opens the settings screen
 ''' (H2181NZ.exe 設定) or the calendar (H2181NZ.exe 年月 店舗From 店舗To 部門From 部門To).
@@ -60,6 +64,7 @@ Public Module H2181NZ_Main
             .txt部門To.Text = strArgs(4)
         End With
         Call sub売上集計(frmCalendar, File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "売上.csv")))
+        AddHandler frmCalendar.Frmプリント範囲_Out, Sub(e) subプリント範囲_Out(frmCalendar, e)
         Return frmCalendar
     End Function
 
@@ -121,5 +126,55 @@ Public Module H2181NZ_Main
             End If
         Next
         Return udtSum
+    End Function
+
+    ''' <summary>
+    ''' Handles the calendar's Frmプリント範囲_Out. The page is the calendar as it stands on the
+    ''' screen, fitted to a landscape page: 5 表示 previews it, 6 即印字 prints it on the default
+    ''' printer, 7 ＰＤＦ writes it to H2181NZ_yyyymm.pdf in the current folder.
+    ''' </summary>
+    Private Sub subプリント範囲_Out(ByVal frm As FrmH2181NZ_カレンダー, ByVal e As Integer)
+        Using bmpPage As New Bitmap(frm.ClientSize.Width, frm.ClientSize.Height)
+            Call sub画面描画(frm, bmpPage, Point.Empty)
+            If e = 7 Then
+                Using docPdf As New PdfDocument, stmPng As New MemoryStream
+                    Dim pdfPage As PdfPage = docPdf.AddPage()
+                    pdfPage.Orientation = PdfSharp.PageOrientation.Landscape
+                    bmpPage.Save(stmPng, Imaging.ImageFormat.Png)
+                    Using gfx As XGraphics = XGraphics.FromPdfPage(pdfPage), imgPage As XImage = XImage.FromStream(stmPng)
+                        Dim rct As RectangleF = Fnc収める枠(bmpPage.Size, New RectangleF(36, 36, CSng(pdfPage.Width.Point) - 72, CSng(pdfPage.Height.Point) - 72))
+                        gfx.DrawImage(imgPage, rct.X, rct.Y, rct.Width, rct.Height)
+                    End Using
+                    docPdf.Save("H2181NZ_" & Replace(frm.txt年月From.Text, "/", "") & ".pdf")
+                End Using
+            Else
+                Using docPrint As New PrintDocument
+                    docPrint.DefaultPageSettings.Landscape = True
+                    AddHandler docPrint.PrintPage, Sub(sender, ev) ev.Graphics.DrawImage(bmpPage, Fnc収める枠(bmpPage.Size, ev.MarginBounds))
+                    If e = 5 Then
+                        Using dlgPreview As New PrintPreviewDialog With {.Document = docPrint}
+                            dlgPreview.ShowDialog(frm)
+                        End Using
+                    Else
+                        docPrint.Print()
+                    End If
+                End Using
+            End If
+        End Using
+    End Sub
+
+    ' Draws the control, then its visible children over it, the front one last.
+    Private Sub sub画面描画(ByVal ctl As Control, ByVal bmpPage As Bitmap, ByVal ptAt As Point)
+        ctl.DrawToBitmap(bmpPage, New Rectangle(ptAt, ctl.Size))
+        For intI As Integer = ctl.Controls.Count - 1 To 0 Step -1
+            Dim ctlChild As Control = ctl.Controls(intI)
+            If ctlChild.Visible Then Call sub画面描画(ctlChild, bmpPage, ptAt + ctlChild.Location)
+        Next
+    End Sub
+
+    ' The largest box of the image's shape within the bounds, at their top left.
+    Private Function Fnc収める枠(ByVal szeImage As Size, ByVal rctBounds As RectangleF) As RectangleF
+        Dim sngScale As Single = Math.Min(rctBounds.Width / szeImage.Width, rctBounds.Height / szeImage.Height)
+        Return New RectangleF(rctBounds.X, rctBounds.Y, szeImage.Width * sngScale, szeImage.Height * sngScale)
     End Function
 End Module

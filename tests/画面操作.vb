@@ -33,6 +33,7 @@ Friend Module 画面操作
                 Thread.Sleep(10)
             End While
         End Using
+        Assert.True(intNext > strSteps.Length, "no window for step " & intNext + 1)
     End Sub
 
     Friend Function Fncカレンダー(ByVal int週開始曜日 As Integer, ByVal int締日 As Integer, ByVal ParamArray strArgs() As String) As FrmH2181NZ_カレンダー
