@@ -313,7 +313,7 @@ Partial Public Class FrmH2181NZ_カレンダー
                     ' are 3, 10, 17, 24 and 31; 38 is past the grid and is skipped by the check
                     ' below.
                     S = (wa - 1) * 7 + intPos
-                    If S < 37 Then
+                    If S <= 37 Then
                         ' Y2.日文字色
                         lblDay(S).ForeColor = Color.Red
                         ' L.色指定
@@ -348,7 +348,7 @@ Partial Public Class FrmH2181NZ_カレンダー
                 lblYoubi(intPos).Tag = 7
                 For wa = 1 To 6
                     S = (wa - 1) * 7 + intPos
-                    If S < 37 Then
+                    If S <= 37 Then
                         ' S2.日文字色
                         lblDay(S).ForeColor = Color.DodgerBlue
                         ' M.色指定

@@ -67,4 +67,15 @@ Public Class カレンダーTest
         Assert.Equal("3", frm.lblKyaku_H.Text)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub 最後のセルも日曜の色になる()
+        ' Saturday first: 2027/01/01, a Friday, is in cell 7, and Sunday the 31st in cell 37.
+        Dim frm As FrmH2181NZ_カレンダー = Fncカレンダー(7, 31, "2027/01", "1", "1", "10", "20")
+        sub操作(frm)
+        Assert.Equal("31", frm.lblDay37.Text)
+        Assert.Equal(Color.Red, frm.lblDay37.ForeColor)
+        Assert.Equal(Color.BlanchedAlmond, frm.pnlBox37.BackColor)
+        frm.Close()
+    End Sub
 End Class
