@@ -75,12 +75,12 @@ Public Module H2181NZ_Main
     ''' udtMonth_Data(j) the 月度 j months before.
     ''' </summary>
     Public Sub sub売上集計(ByVal frm As FrmH2181NZ_カレンダー, ByVal strLines() As String)
-        Dim strRows As New List(Of String())
+        Dim strRows As New List(Of (dtm日付 As Date, strItem As String()))
         For Each strLine As String In strLines.Skip(1)
             Dim strItem() As String = strLine.Split(","c)
             If CInt(strItem(1)) >= CInt(frm.txt店舗From.Text) AndAlso CInt(strItem(1)) <= CInt(frm.txt店舗To.Text) AndAlso
                CInt(strItem(2)) >= CInt(frm.txt部門From.Text) AndAlso CInt(strItem(2)) <= CInt(frm.txt部門To.Text) Then
-                strRows.Add(strItem)
+                strRows.Add((CDate(strItem(0)), strItem))
             End If
         Next
 
@@ -114,15 +114,14 @@ Public Module H2181NZ_Main
         dtmE = CDate(Format(obj日付.mintEnd月日付, "0000/00/00"))
     End Sub
 
-    Private Function Fnc売上合計(ByVal strRows As List(Of String()), ByVal dtmFrom As Date, ByVal dtmTo As Date) As FrmH2181NZ_カレンダー.Ddata
+    Private Function Fnc売上合計(ByVal strRows As List(Of (dtm日付 As Date, strItem As String())), ByVal dtmFrom As Date, ByVal dtmTo As Date) As FrmH2181NZ_カレンダー.Ddata
         Dim udtSum As New FrmH2181NZ_カレンダー.Ddata
-        For Each strItem As String() In strRows
-            Dim dtm日付 As Date = CDate(strItem(0))
-            If dtm日付 >= dtmFrom AndAlso dtm日付 <= dtmTo Then
-                udtSum.intKyaku += CInt(strItem(3))
-                udtSum.intKosu += CInt(strItem(4))
-                udtSum.lngUrkei += CLng(strItem(5))
-                udtSum.lngSori += CLng(strItem(6))
+        For Each row In strRows
+            If row.dtm日付 >= dtmFrom AndAlso row.dtm日付 <= dtmTo Then
+                udtSum.intKyaku += CInt(row.strItem(3))
+                udtSum.intKosu += CInt(row.strItem(4))
+                udtSum.lngUrkei += CLng(row.strItem(5))
+                udtSum.lngSori += CLng(row.strItem(6))
             End If
         Next
         Return udtSum
