@@ -49,7 +49,7 @@ Public Class カレンダーTest
     <Theory>
     <InlineData("2027/02", 31, "2027/02/01", "2027/02/28")>
     <InlineData("2027/01", 20, "2026/12/21", "2027/01/20")>
-    <InlineData("2027/03", 20, "2027/02/21", "2027/03/20")>
+    <InlineData("2027/03", 30, "2027/03/01", "2027/03/30")>
     Public Sub 月度の範囲(ByVal str年月 As String, ByVal int締日 As Integer, ByVal strFrom As String, ByVal strTo As String)
         Dim frm As FrmH2181NZ_カレンダー = Fncカレンダー(1, int締日, str年月, "1", "1", "10", "20")
         sub操作(frm)
