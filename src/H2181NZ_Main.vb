@@ -62,6 +62,12 @@ Public Module H2181NZ_Main
             .txt店舗To.Text = strArgs(2)
             .txt部門From.Text = strArgs(3)
             .txt部門To.Text = strArgs(4)
+            .lbl店舗NmFrom.Text = ""
+            .lbl店舗NmTo.Text = ""
+            .lbl部門NmFrom.Text = ""
+            .lbl部門NmTo.Text = ""
+            .lblCondNm.Text = ""
+            .txtCond.Text = ""
         End With
         Call sub売上集計(frmCalendar, File.ReadAllLines(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "売上.csv")))
         AddHandler frmCalendar.Frmプリント範囲_Out, Sub(e) subプリント範囲_Out(frmCalendar, e)

@@ -11,6 +11,7 @@ Public Class カレンダーTest
         Assert.Equal("  日 Sun", frm.lblYoubi7.Text)
         Assert.Equal("2026/11/01", frm.lbl年月From.Text)
         Assert.Equal("2026/11/30", frm.lbl年月To.Text)
+        Assert.Equal({"", ""}, {frm.lbl店舗NmFrom.Text, frm.txtCond.Text})
         ' 2026/11/01 is a Sunday, in the seventh column; the 30th lies 29 cells on.
         Assert.False(frm.pnlBox6.Visible)
         Assert.Equal("1", frm.lblDay7.Text)
