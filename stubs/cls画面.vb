@@ -12,7 +12,7 @@ Namespace cls画面
 
     ''' <summary>
     ''' Asks for the password, a number; OK or Enter closes it. mintPassWord holds the number, 0 when
-    ''' the box is empty.
+    ''' the box is empty or holds no whole number.
     ''' </summary>
     Public Class FrmPassWord
         Inherits Form
@@ -40,7 +40,7 @@ Namespace cls画面
         End Sub
 
         Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
-            mintPassWord = CInt(Val(txtPassWord.Text))
+            Integer.TryParse(txtPassWord.Text, mintPassWord)
             MyBase.OnFormClosed(e)
         End Sub
     End Class

@@ -1,11 +1,14 @@
 Imports H2181NZ
 
 Public Class 設定Test
-    <Fact>
-    Public Sub パスワード違いで閉じる()
+    ' The right password with more typed after it: a letter, or digits past an Integer.
+    <Theory>
+    <InlineData("q")>
+    <InlineData("0000000")>
+    Public Sub パスワード違いで閉じる(ByVal strAfter As String)
         H2181NZ_Main.sub設定読込()
         Dim frm As New FrmH2181NZ_設定
-        sub操作(frm, "FrmPassWord type 1", "FrmPassWord key Return", "MessageBoxForm key Return")
+        sub操作(frm, "FrmPassWord type " & H2181NZ_Main.gintIniSuperPassWord & strAfter, "FrmPassWord key Return", "MessageBoxForm key Return")
         Assert.True(frm.IsDisposed)
     End Sub
 
