@@ -197,25 +197,24 @@ Partial Public Class FrmH2181NZ_カレンダー
                         lblKosu(intI).ForeColor = Color.Red
                     End If
                 End If
-                If CInt(lblURKEI(intI).Text) = 0 Then
+                If CLng(lblURKEI(intI).Text) = 0 Then
                     lblURKEI(intI).ForeColor = Color.Gray
                 Else
-                    If CInt(lblUrkei_H.Text) > CInt(lblURKEI(intI).Text) Then
+                    If CLng(lblUrkei_H.Text) > CLng(lblURKEI(intI).Text) Then
                         lblURKEI(intI).ForeColor = Color.Red
                     End If
                 End If
-                If CInt(lblSori(intI).Text) = 0 Then
+                If CLng(lblSori(intI).Text) = 0 Then
                     lblSori(intI).ForeColor = Color.Gray
                 Else
-                    If CInt(lblSori_H.Text) > CInt(lblSori(intI).Text) Then
+                    If CLng(lblSori_H.Text) > CLng(lblSori(intI).Text) Then
                         lblSori(intI).ForeColor = Color.Red
                     End If
                 End If
             End If
         Next
 
-        ' Monthly totals turn red when they are below the matching _MZ value. They are read as
-        ' Long, while the daily cells above are read as Integer.
+        ' Monthly totals turn red when they are below the matching _MZ value.
         If CLng(lblKyaku_M.Text) < CLng(lblKyaku_MZ.Text) Then
             lblKyaku_M.ForeColor = Color.Red
         End If

@@ -51,4 +51,16 @@ Public Class 売上Test
         Assert.Equal("1", frm.lblMKyaku2.Text)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub 売上金額と粗利額はIntegerを超えても色分けする()
+        Dim frm As FrmH2181NZ_カレンダー = Fncカレンダー(1, 31, "2026/11", "1", "1", "10", "20")
+        H2181NZ_Main.sub売上集計(frm, {"日付,店舗,部門,客数,数量,売上金額,粗利額",
+            "2026/11/05,1,10,1,1,2500000000,2200000000", "2026/11/06,1,10,1,1,1,1"})
+        sub操作(frm)
+        Assert.Equal("2,500,000,000", frm.lblUrkei5.Text)
+        Assert.Equal(Color.Black, frm.lblUrkei5.ForeColor)
+        Assert.Equal(Color.Red, frm.lblSori6.ForeColor)
+        frm.Close()
+    End Sub
 End Class
