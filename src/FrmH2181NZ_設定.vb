@@ -63,10 +63,10 @@ Partial Public Class FrmH2181NZ_設定
         'キー機能（F1～F12でファンクションキークリック動作実行）
 
         'F1～F12の時 キーコード112～123 の並び
-        If e.KeyCode >= 112 And e.KeyCode <= 123 Then
-            ' Key codes 112 to 123 minus 111 give button numbers 1 to 12. For example, F12 (123)
-            ' becomes 12, which is F実行.
-            CntFP.cntFkey_Down_Chk(e.KeyCode - 111)
+        If e.KeyCode >= Keys.F1 And e.KeyCode <= Keys.F12 Then
+            ' Keys.F1 to Keys.F12 give button numbers 1 to 12. For example, F12 becomes 12, which is
+            ' F実行.
+            CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         End If
     End Sub
 
