@@ -88,32 +88,32 @@ Partial Public Class FrmH2181NZ_カレンダー
         CntFP.mcntFPintF_FUNC(0) = True
 
         '戻る
-        CntFP.mcntFPintF_FUNC(1) = True
-        CntFP.mcntFPstrL_NAME(1) = "F1"
-        CntFP.mcntFPstrB_NAME(1) = "戻る"
-        CntFP.mcntFPcolBColor(1) = Color.LightCoral
-        CntFP.mcntFPcolFColor(1) = Color.Black
+        CntFP.mcntFPintF_FUNC(C_F終了) = True
+        CntFP.mcntFPstrL_NAME(C_F終了) = "F1"
+        CntFP.mcntFPstrB_NAME(C_F終了) = "戻る"
+        CntFP.mcntFPcolBColor(C_F終了) = Color.LightCoral
+        CntFP.mcntFPcolFColor(C_F終了) = Color.Black
 
         '表　示
-        CntFP.mcntFPintF_FUNC(5) = True
-        CntFP.mcntFPstrL_NAME(5) = "F5"
-        CntFP.mcntFPstrB_NAME(5) = "表示"
-        CntFP.mcntFPcolBColor(5) = gcolB表示
-        CntFP.mcntFPcolFColor(5) = gcolF表示
+        CntFP.mcntFPintF_FUNC(C_F印刷) = True
+        CntFP.mcntFPstrL_NAME(C_F印刷) = "F5"
+        CntFP.mcntFPstrB_NAME(C_F印刷) = "表示"
+        CntFP.mcntFPcolBColor(C_F印刷) = gcolB表示
+        CntFP.mcntFPcolFColor(C_F印刷) = gcolF表示
 
         '即印字
-        CntFP.mcntFPintF_FUNC(6) = True
-        CntFP.mcntFPstrL_NAME(6) = "F6"
-        CntFP.mcntFPstrB_NAME(6) = "即印字"
-        CntFP.mcntFPcolBColor(6) = gcolB即印字
-        CntFP.mcntFPcolFColor(6) = gcolF即印字
+        CntFP.mcntFPintF_FUNC(C_F即印刷) = True
+        CntFP.mcntFPstrL_NAME(C_F即印刷) = "F6"
+        CntFP.mcntFPstrB_NAME(C_F即印刷) = "即印字"
+        CntFP.mcntFPcolBColor(C_F即印刷) = gcolB即印字
+        CntFP.mcntFPcolFColor(C_F即印刷) = gcolF即印字
 
         'ＰＤＦ
-        CntFP.mcntFPintF_FUNC(7) = True
-        CntFP.mcntFPstrL_NAME(7) = "F7"
-        CntFP.mcntFPstrB_NAME(7) = "ＰＤＦ"
-        CntFP.mcntFPcolBColor(7) = gcolBＰＤＦ
-        CntFP.mcntFPcolFColor(7) = gcolFＰＤＦ
+        CntFP.mcntFPintF_FUNC(C_FＰＤＦ) = True
+        CntFP.mcntFPstrL_NAME(C_FＰＤＦ) = "F7"
+        CntFP.mcntFPstrB_NAME(C_FＰＤＦ) = "ＰＤＦ"
+        CntFP.mcntFPcolBColor(C_FＰＤＦ) = gcolBＰＤＦ
+        CntFP.mcntFPcolFColor(C_FＰＤＦ) = gcolFＰＤＦ
 
         ' Fkey copies the enable flags of all 24 keys, so it must run after every key above is
         ' set.
@@ -199,15 +199,15 @@ Partial Public Class FrmH2181NZ_カレンダー
         ' Keys 5, 6 and 7 only raise Frmプリント範囲_Out with their key number, and the handler of that
         ' event decides the output. Any other key does nothing here.
         Select Case e
-            Case 1 '戻る
+            Case C_F終了 '戻る
                 '-----------------------------------------------------------------------
                 Me.Close()
-            Case 6 '即印
-                RaiseEvent Frmプリント範囲_Out(6)
-            Case 5 '表示
-                RaiseEvent Frmプリント範囲_Out(5)
-            Case 7 'PDF出力
-                RaiseEvent Frmプリント範囲_Out(7)
+            Case C_F即印刷 '即印
+                RaiseEvent Frmプリント範囲_Out(C_F即印刷)
+            Case C_F印刷 '表示
+                RaiseEvent Frmプリント範囲_Out(C_F印刷)
+            Case C_FＰＤＦ 'PDF出力
+                RaiseEvent Frmプリント範囲_Out(C_FＰＤＦ)
         End Select
         e = 0
     End Sub
