@@ -259,7 +259,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblDay(9) = lblDay9
         lblDay(10) = lblDay10
         lblDay(11) = lblDay11
-        lblDay(C_F実行) = lblDay12
+        lblDay(12) = lblDay12
         lblDay(13) = lblDay13
         lblDay(14) = lblDay14
         lblDay(15) = lblDay15
@@ -298,7 +298,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         pnlBox(9) = pnlBox9
         pnlBox(10) = pnlBox10
         pnlBox(11) = pnlBox11
-        pnlBox(C_F実行) = pnlBox12
+        pnlBox(12) = pnlBox12
         pnlBox(13) = pnlBox13
         pnlBox(14) = pnlBox14
         pnlBox(15) = pnlBox15
@@ -337,7 +337,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblKyaku(9) = lblKyaku9
         lblKyaku(10) = lblKyaku10
         lblKyaku(11) = lblKyaku11
-        lblKyaku(C_F実行) = lblKyaku12
+        lblKyaku(12) = lblKyaku12
         lblKyaku(13) = lblKyaku13
         lblKyaku(14) = lblKyaku14
         lblKyaku(15) = lblKyaku15
@@ -376,7 +376,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblKosu(9) = lblKosu9
         lblKosu(10) = lblKosu10
         lblKosu(11) = lblKosu11
-        lblKosu(C_F実行) = lblKosu12
+        lblKosu(12) = lblKosu12
         lblKosu(13) = lblKosu13
         lblKosu(14) = lblKosu14
         lblKosu(15) = lblKosu15
@@ -415,7 +415,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblURKEI(9) = lblUrkei9
         lblURKEI(10) = lblUrkei10
         lblURKEI(11) = lblUrkei11
-        lblURKEI(C_F実行) = lblUrkei12
+        lblURKEI(12) = lblUrkei12
         lblURKEI(13) = lblUrkei13
         lblURKEI(14) = lblUrkei14
         lblURKEI(15) = lblUrkei15
@@ -454,7 +454,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblSori(9) = lblSori9
         lblSori(10) = lblSori10
         lblSori(11) = lblSori11
-        lblSori(C_F実行) = lblSori12
+        lblSori(12) = lblSori12
         lblSori(13) = lblSori13
         lblSori(14) = lblSori14
         lblSori(15) = lblSori15
@@ -493,7 +493,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblTenki(9) = lblTenki9
         lblTenki(10) = lblTenki10
         lblTenki(11) = lblTenki11
-        lblTenki(C_F実行) = lblTenki12
+        lblTenki(12) = lblTenki12
         lblTenki(13) = lblTenki13
         lblTenki(14) = lblTenki14
         lblTenki(15) = lblTenki15
@@ -532,7 +532,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblMYyyyMm(9) = lblMYyyyMm9
         lblMYyyyMm(10) = lblMYyyyMm10
         lblMYyyyMm(11) = lblMYyyyMm11
-        lblMYyyyMm(C_F実行) = lblMYyyyMm12
+        lblMYyyyMm(12) = lblMYyyyMm12
         lblMYyyyMm(13) = lblMYyyyMm13
         lblMUrkei(1) = lblMUrkei1
         lblMUrkei(2) = lblMUrkei2
@@ -545,7 +545,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblMUrkei(9) = lblMUrkei9
         lblMUrkei(10) = lblMUrkei10
         lblMUrkei(11) = lblMUrkei11
-        lblMUrkei(C_F実行) = lblMUrkei12
+        lblMUrkei(12) = lblMUrkei12
         lblMUrkei(13) = lblMUrkei13
         lblMKosu(1) = lblMKosu1
         lblMKosu(2) = lblMKosu2
@@ -558,7 +558,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblMKosu(9) = lblMKosu9
         lblMKosu(10) = lblMKosu10
         lblMKosu(11) = lblMKosu11
-        lblMKosu(C_F実行) = lblMKosu12
+        lblMKosu(12) = lblMKosu12
         lblMKosu(13) = lblMKosu13
         lblMKyaku(1) = lblMKyaku1
         lblMKyaku(2) = lblMKyaku2
@@ -571,7 +571,7 @@ Partial Public Class FrmH2181NZ_カレンダー
         lblMKyaku(9) = lblMKyaku9
         lblMKyaku(10) = lblMKyaku10
         lblMKyaku(11) = lblMKyaku11
-        lblMKyaku(C_F実行) = lblMKyaku12
+        lblMKyaku(12) = lblMKyaku12
         lblMKyaku(13) = lblMKyaku13
     End Sub
 End Class
