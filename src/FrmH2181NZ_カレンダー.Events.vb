@@ -297,14 +297,14 @@ Partial Public Class FrmH2181NZ_カレンダー
     Private Sub sub曜日設定_Sub(ByVal intPos As Integer, ByVal intYoubi As Integer)
         Dim S As Integer
         Dim wa As Integer
-        ' Y.コントロール色
+        ' コントロール色
         lblYoubi(intPos).ForeColor = Color.White
         lblYoubi(intPos).BackColor = Color.DimGray
 
         Select Case intYoubi
             Case 1
                 lblYoubi(intPos).Text = "  日 Sun"
-                ' Y1.色指定
+                ' 色指定
                 lblYoubi(intPos).BackColor = Color.Red
                 ' Tag keeps the weekday number 1 to 7 for this column, whatever the start day is.
                 lblYoubi(intPos).Tag = 1
@@ -314,9 +314,9 @@ Partial Public Class FrmH2181NZ_カレンダー
                     ' below.
                     S = (wa - 1) * 7 + intPos
                     If S <= 37 Then
-                        ' Y2.日文字色
+                        ' 日文字色
                         lblDay(S).ForeColor = Color.Red
-                        ' L.色指定
+                        ' 色指定
                         pnlBox(S).BackColor = Color.BlanchedAlmond
                         lblDay(S).BackColor = Color.BlanchedAlmond
                         lblKyaku(S).BackColor = Color.BlanchedAlmond
@@ -343,15 +343,15 @@ Partial Public Class FrmH2181NZ_カレンダー
                 lblYoubi(intPos).Tag = 6
             Case 7                              '土曜日
                 lblYoubi(intPos).Text = "  土 Sat"
-                ' S1.色指定
+                ' 色指定
                 lblYoubi(intPos).BackColor = Color.DodgerBlue
                 lblYoubi(intPos).Tag = 7
                 For wa = 1 To 6
                     S = (wa - 1) * 7 + intPos
                     If S <= 37 Then
-                        ' S2.日文字色
+                        ' 日文字色
                         lblDay(S).ForeColor = Color.DodgerBlue
-                        ' M.色指定
+                        ' 色指定
                         pnlBox(S).BackColor = Color.LightBlue
                         lblDay(S).BackColor = Color.LightBlue
                         lblKyaku(S).BackColor = Color.LightBlue
