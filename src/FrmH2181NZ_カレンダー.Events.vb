@@ -209,26 +209,21 @@ Partial Public Class FrmH2181NZ_カレンダー
             Case C_FＰＤＦ 'PDF出力
                 RaiseEvent Frmプリント範囲_Out(C_FＰＤＦ)
         End Select
-        e = 0
     End Sub
     Private Sub sub処理開始()
         Dim i As Integer
         Dim j As Integer
-        Dim S As Integer
-        Dim E As Integer
-        Dim WSP As Integer
+        Dim intPos As Integer
         j = 0
         ' Day data runs from 1 while grid slots run from mint開始場所 to mint終了場所. If day 1 falls in
         ' slot 4, day j is shown in slot j + 3. If the start slot is after the end slot, no day is
         ' written.
-        S = mint開始場所
-        E = mint終了場所
-        For WSP = S To E
+        For intPos = mint開始場所 To mint終了場所
             j = j + 1
-            lblKyaku(WSP).Text = Format(udtDay_Data(j).intKyaku, "##,###,###,##0")
-            lblKosu(WSP).Text = Format(udtDay_Data(j).intKosu, "##,###,###,##0")
-            lblURKEI(WSP).Text = Format(udtDay_Data(j).lngUrkei, "##,###,###,##0")
-            lblSori(WSP).Text = Format(udtDay_Data(j).lngSori, "##,###,###,##0")
+            lblKyaku(intPos).Text = Format(udtDay_Data(j).intKyaku, "##,###,###,##0")
+            lblKosu(intPos).Text = Format(udtDay_Data(j).intKosu, "##,###,###,##0")
+            lblURKEI(intPos).Text = Format(udtDay_Data(j).lngUrkei, "##,###,###,##0")
+            lblSori(intPos).Text = Format(udtDay_Data(j).lngSori, "##,###,###,##0")
         Next
 
         ' Entries 32 and 33 lie past the 31 day entries and fill the _M and _MZ total rows.
