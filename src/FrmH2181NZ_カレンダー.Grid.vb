@@ -121,13 +121,13 @@ Partial Public Class FrmH2181NZ_カレンダー
                 Exit For
             End If
         Next
-        Dim int示場 As Integer
+        Dim int経過日数 As Integer
         'データをセットする
 
-        int示場 = -1
+        int経過日数 = -1
         For intI = mint開始場所 To 37
-            int示場 += 1
-            dtmKijyunDay = mdtmS_Date.AddDays(int示場)
+            int経過日数 += 1
+            dtmKijyunDay = mdtmS_Date.AddDays(int経過日数)
             ' The loop also ends at cell 37, even if the period has not reached its end date.
             If dtmKijyunDay > mdtmE_Date Then
                 Exit For
