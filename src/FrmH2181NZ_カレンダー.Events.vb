@@ -213,17 +213,17 @@ Partial Public Class FrmH2181NZ_カレンダー
     Private Sub sub処理開始()
         Dim i As Integer
         Dim j As Integer
-        Dim intPos As Integer
+        Dim intSlot As Integer
         j = 0
         ' Day data runs from 1 while grid slots run from mint開始場所 to mint終了場所. If day 1 falls in
         ' slot 4, day j is shown in slot j + 3. If the start slot is after the end slot, no day is
         ' written.
-        For intPos = mint開始場所 To mint終了場所
+        For intSlot = mint開始場所 To mint終了場所
             j = j + 1
-            lblKyaku(intPos).Text = Format(udtDay_Data(j).intKyaku, "##,###,###,##0")
-            lblKosu(intPos).Text = Format(udtDay_Data(j).intKosu, "##,###,###,##0")
-            lblURKEI(intPos).Text = Format(udtDay_Data(j).lngUrkei, "##,###,###,##0")
-            lblSori(intPos).Text = Format(udtDay_Data(j).lngSori, "##,###,###,##0")
+            lblKyaku(intSlot).Text = Format(udtDay_Data(j).intKyaku, "##,###,###,##0")
+            lblKosu(intSlot).Text = Format(udtDay_Data(j).intKosu, "##,###,###,##0")
+            lblURKEI(intSlot).Text = Format(udtDay_Data(j).lngUrkei, "##,###,###,##0")
+            lblSori(intSlot).Text = Format(udtDay_Data(j).lngSori, "##,###,###,##0")
         Next
 
         ' Entries 32 and 33 lie past the 31 day entries and fill the _M and _MZ total rows.
@@ -290,8 +290,8 @@ Partial Public Class FrmH2181NZ_カレンダー
         Next
     End Sub
     Private Sub sub曜日設定_Sub(ByVal intPos As Integer, ByVal intYoubi As Integer)
-        Dim S As Integer
-        Dim wa As Integer
+        Dim intSlot As Integer
+        Dim intWeek As Integer
         ' コントロール色
         lblYoubi(intPos).ForeColor = Color.White
         lblYoubi(intPos).BackColor = Color.DimGray
@@ -303,22 +303,22 @@ Partial Public Class FrmH2181NZ_カレンダー
                 lblYoubi(intPos).BackColor = Color.Red
                 ' Tag keeps the weekday number 1 to 7 for this column, whatever the start day is.
                 lblYoubi(intPos).Tag = 1
-                For wa = 1 To 6
+                For intWeek = 1 To 6
                     ' Slots of one column are 7 apart over up to six week rows. For column 3 they
                     ' are 3, 10, 17, 24 and 31; 38 is past the grid and is skipped by the check
                     ' below.
-                    S = (wa - 1) * 7 + intPos
-                    If S <= 37 Then
+                    intSlot = (intWeek - 1) * 7 + intPos
+                    If intSlot <= 37 Then
                         ' 日文字色
-                        lblDay(S).ForeColor = Color.Red
+                        lblDay(intSlot).ForeColor = Color.Red
                         ' 色指定
-                        pnlBox(S).BackColor = Color.BlanchedAlmond
-                        lblDay(S).BackColor = Color.BlanchedAlmond
-                        lblKyaku(S).BackColor = Color.BlanchedAlmond
-                        lblKosu(S).BackColor = Color.BlanchedAlmond
-                        lblURKEI(S).BackColor = Color.BlanchedAlmond
-                        lblSori(S).BackColor = Color.BlanchedAlmond
-                        lblTenki(S).BackColor = Color.BlanchedAlmond
+                        pnlBox(intSlot).BackColor = Color.BlanchedAlmond
+                        lblDay(intSlot).BackColor = Color.BlanchedAlmond
+                        lblKyaku(intSlot).BackColor = Color.BlanchedAlmond
+                        lblKosu(intSlot).BackColor = Color.BlanchedAlmond
+                        lblURKEI(intSlot).BackColor = Color.BlanchedAlmond
+                        lblSori(intSlot).BackColor = Color.BlanchedAlmond
+                        lblTenki(intSlot).BackColor = Color.BlanchedAlmond
                     End If
                 Next
             Case 2
@@ -341,19 +341,19 @@ Partial Public Class FrmH2181NZ_カレンダー
                 ' 色指定
                 lblYoubi(intPos).BackColor = Color.DodgerBlue
                 lblYoubi(intPos).Tag = 7
-                For wa = 1 To 6
-                    S = (wa - 1) * 7 + intPos
-                    If S <= 37 Then
+                For intWeek = 1 To 6
+                    intSlot = (intWeek - 1) * 7 + intPos
+                    If intSlot <= 37 Then
                         ' 日文字色
-                        lblDay(S).ForeColor = Color.DodgerBlue
+                        lblDay(intSlot).ForeColor = Color.DodgerBlue
                         ' 色指定
-                        pnlBox(S).BackColor = Color.LightBlue
-                        lblDay(S).BackColor = Color.LightBlue
-                        lblKyaku(S).BackColor = Color.LightBlue
-                        lblKosu(S).BackColor = Color.LightBlue
-                        lblURKEI(S).BackColor = Color.LightBlue
-                        lblSori(S).BackColor = Color.LightBlue
-                        lblTenki(S).BackColor = Color.LightBlue
+                        pnlBox(intSlot).BackColor = Color.LightBlue
+                        lblDay(intSlot).BackColor = Color.LightBlue
+                        lblKyaku(intSlot).BackColor = Color.LightBlue
+                        lblKosu(intSlot).BackColor = Color.LightBlue
+                        lblURKEI(intSlot).BackColor = Color.LightBlue
+                        lblSori(intSlot).BackColor = Color.LightBlue
+                        lblTenki(intSlot).BackColor = Color.LightBlue
                     End If
                 Next
         End Select
