@@ -65,7 +65,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi1.Location = New System.Drawing.Point(3, C_F実行)
+        Me.lblYoubi1.Location = New System.Drawing.Point(3, 12)
         Me.lblYoubi1.Name = "lblYoubi1"
         Me.lblYoubi1.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi1.TabIndex = 22
@@ -409,7 +409,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi2.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi2.Location = New System.Drawing.Point(106, C_F実行)
+        Me.lblYoubi2.Location = New System.Drawing.Point(106, 12)
         Me.lblYoubi2.Name = "lblYoubi2"
         Me.lblYoubi2.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi2.TabIndex = 58
@@ -688,7 +688,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi3.Location = New System.Drawing.Point(209, C_F実行)
+        Me.lblYoubi3.Location = New System.Drawing.Point(209, 12)
         Me.lblYoubi3.Name = "lblYoubi3"
         Me.lblYoubi3.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi3.TabIndex = 95
@@ -970,7 +970,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi4.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi4.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi4.Location = New System.Drawing.Point(312, C_F実行)
+        Me.lblYoubi4.Location = New System.Drawing.Point(312, 12)
         Me.lblYoubi4.Name = "lblYoubi4"
         Me.lblYoubi4.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi4.TabIndex = 132

@@ -303,7 +303,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi5.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi5.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi5.Location = New System.Drawing.Point(415, Me.C_F実行)
+        Me.lblYoubi5.Location = New System.Drawing.Point(415, 12)
         Me.lblYoubi5.Name = "lblYoubi5"
         Me.lblYoubi5.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi5.TabIndex = 169
@@ -640,7 +640,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi6.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.lblYoubi6.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi6.Location = New System.Drawing.Point(518, Me.C_F実行)
+        Me.lblYoubi6.Location = New System.Drawing.Point(518, 12)
         Me.lblYoubi6.Name = "lblYoubi6"
         Me.lblYoubi6.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi6.TabIndex = 206
@@ -976,7 +976,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.lblYoubi7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblYoubi7.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblYoubi7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblYoubi7.Location = New System.Drawing.Point(621, Me.C_F実行)
+        Me.lblYoubi7.Location = New System.Drawing.Point(621, 12)
         Me.lblYoubi7.Name = "lblYoubi7"
         Me.lblYoubi7.Size = New System.Drawing.Size(103, 24)
         Me.lblYoubi7.TabIndex = 243

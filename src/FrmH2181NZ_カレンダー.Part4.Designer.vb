@@ -86,7 +86,7 @@ Partial Class FrmH2181NZ_カレンダー
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Label3.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3.ForeColor = System.Drawing.Color.White
-        Me.Label3.Location = New System.Drawing.Point(725, C_F実行)
+        Me.Label3.Location = New System.Drawing.Point(725, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(271, 24)
         Me.Label3.TabIndex = 267
