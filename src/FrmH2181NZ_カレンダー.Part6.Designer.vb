@@ -6,7 +6,7 @@ Partial Class FrmH2181NZ_カレンダー
         '  
         'pnlBox6  
         '  
-        Me.pnlBox6.BorderStyle = System.Windows.Forms.BorderStyle.[Fixed3D]
+        Me.pnlBox6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlBox6.Controls.Add(Me.lblSori6)
         Me.pnlBox6.Controls.Add(Me.lblKyaku6)
         Me.pnlBox6.Controls.Add(Me.lblKosu6)
@@ -21,7 +21,7 @@ Partial Class FrmH2181NZ_カレンダー
         'pnlBox5  
         '  
         Me.pnlBox5.BackColor = System.Drawing.Color.White
-        Me.pnlBox5.BorderStyle = System.Windows.Forms.BorderStyle.[Fixed3D]
+        Me.pnlBox5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlBox5.Controls.Add(Me.lblSori5)
         Me.pnlBox5.Controls.Add(Me.lblKyaku5)
         Me.pnlBox5.Controls.Add(Me.lblKosu5)
@@ -36,7 +36,7 @@ Partial Class FrmH2181NZ_カレンダー
         'pnlBox3  
         '  
         Me.pnlBox3.BackColor = System.Drawing.Color.White
-        Me.pnlBox3.BorderStyle = System.Windows.Forms.BorderStyle.[Fixed3D]
+        Me.pnlBox3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlBox3.Controls.Add(Me.lblSori3)
         Me.pnlBox3.Controls.Add(Me.lblKyaku3)
         Me.pnlBox3.Controls.Add(Me.lblKosu3)
@@ -51,7 +51,7 @@ Partial Class FrmH2181NZ_カレンダー
         'pnlBox4  
         '  
         Me.pnlBox4.BackColor = System.Drawing.Color.White
-        Me.pnlBox4.BorderStyle = System.Windows.Forms.BorderStyle.[Fixed3D]
+        Me.pnlBox4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlBox4.Controls.Add(Me.lblSori4)
         Me.pnlBox4.Controls.Add(Me.lblKyaku4)
         Me.pnlBox4.Controls.Add(Me.lblKosu4)
@@ -66,7 +66,7 @@ Partial Class FrmH2181NZ_カレンダー
         'pnlBox2  
         '  
         Me.pnlBox2.BackColor = System.Drawing.Color.White
-        Me.pnlBox2.BorderStyle = System.Windows.Forms.BorderStyle.[Fixed3D]
+        Me.pnlBox2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlBox2.Controls.Add(Me.lblTenki2)
         Me.pnlBox2.Controls.Add(Me.lblDay2)
         Me.pnlBox2.Controls.Add(Me.lblSori2)
@@ -81,7 +81,7 @@ Partial Class FrmH2181NZ_カレンダー
         'pnlBox1  
         '  
         Me.pnlBox1.BackColor = System.Drawing.Color.White
-        Me.pnlBox1.BorderStyle = System.Windows.Forms.BorderStyle.[Fixed3D]
+        Me.pnlBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlBox1.Controls.Add(Me.lblTenki1)
         Me.pnlBox1.Controls.Add(Me.lblDay1)
         Me.pnlBox1.Controls.Add(Me.lblSori1)
